@@ -1,11 +1,36 @@
 Public Class FrmErrTests
 
+    ' The hidden boxes of the models, in the order of the Model list.
+    Private Shared ReadOnly Boxes As String() = {"AMC100K", "AMC100F", "AMC100FV3", "ASTRA100K01", "KASBY02F", "LADOGAF", "LADOGAK", "MERQURYK", "MICRO103K", "MICRO106K", "OKA102K", "ORION100K", "SAMSUNG250", "SAMSUNG4615", "STRIHMK", "EKR2102K", "EKR3102K", "ELVESMK", "WAB04RK"}
+
     Private Shared Sub ClickMenu(ByVal form As Form, ByVal text As String)
         For Each item As MenuItem In form.Menu.MenuItems
             If item.Text = text Then item.PerformClick() : Return
         Next
         Throw New ArgumentException("No menu item " & text)
     End Sub
+
+    ' Runs the action and returns the prompt of the message box it shows (closing the box), or
+    ' Nothing when it shows none. Mono's message box keeps its prompt in msgbox_text.
+    Private Shared Function Prompt(ByVal action As Action) As String
+        Dim shown As String = Nothing
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each box As Form In Application.OpenForms
+                                       If TypeOf box Is ErrorKKTPPC.FrmErr Then Continue For
+                                       shown = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                                       box.Close()
+                                       Exit For
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Return shown
+    End Function
 
     Private Shared Function Shown() As ErrorKKTPPC.FrmErr
         Dim form As New ErrorKKTPPC.FrmErr()
@@ -43,6 +68,50 @@ Public Class FrmErrTests
         Dim form As ErrorKKTPPC.FrmErr = Shown()
         ClickMenu(form, "Выход")
         Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub EachModelShowsItsOwnErrorsAndActions()
+        Using form As ErrorKKTPPC.FrmErr = Shown()
+            Dim model As ComboBox = CType(form.Controls("Model"), ComboBox)
+            For i As Integer = 0 To Boxes.Length - 1
+                Dim index As Integer = i
+                Assert.Null(Prompt(Sub() model.SelectedIndex = index))
+                Assert.Equal(form.Controls(Boxes(i)).Text, form.Controls("TxtE").Text)
+                Assert.Equal(form.Controls(Boxes(i) & "d").Text, form.Controls("TxtD").Text)
+            Next
+            Assert.Equal("А модель выбрать?", Prompt(Sub() model.SelectedIndex = -1))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FindSelectsTheCodeInBothWindows()
+        Using form As ErrorKKTPPC.FrmErr = Shown()
+            Dim errors As TextBox = CType(form.Controls("TxtE"), TextBox), actions As TextBox = CType(form.Controls("TxtD"), TextBox)
+            CType(form.Controls("Model"), ComboBox).SelectedIndex = 0
+            form.Controls("TxtSearch").Text = "02"
+            Assert.Null(Prompt(Sub() ClickMenu(form, "Найти")))
+            Assert.Equal(vbLf & "02 ", errors.SelectedText)
+            Assert.Equal(vbLf & "02 ", actions.SelectedText)
+
+            ' A code missing from the actions window still selects it in the errors window.
+            actions.Text = "none" & vbCrLf
+            form.Controls("TxtSearch").Text = "03"
+            Assert.Null(Prompt(Sub() ClickMenu(form, "Найти")))
+            Assert.Equal(vbLf & "03 ", errors.SelectedText)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FindReportsACodeMissingFromTheErrorsWindow()
+        Using form As ErrorKKTPPC.FrmErr = Shown()
+            CType(form.Controls("Model"), ComboBox).SelectedIndex = 0
+            ' An unknown code, and the first line, which never matches.
+            For Each code As String In {"99", Split(form.Controls("TxtE").Text)(0)}
+                form.Controls("TxtSearch").Text = code
+                Assert.Equal("Искомая ошибка не найдена.", Prompt(Sub() ClickMenu(form, "Найти")))
+            Next
+        End Using
     End Sub
 
 End Class
