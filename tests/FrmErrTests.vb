@@ -13,12 +13,12 @@ Public Class FrmErrTests
     ' Runs the action and returns the prompt of the message box it shows (closing the box), or
     ' Nothing when it shows none. Mono's message box keeps its prompt in msgbox_text.
     Private Shared Function Prompt(ByVal action As Action) As String
-        Dim shown As String = Nothing
+        Dim prompted As String = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each box As Form In Application.OpenForms
                                        If TypeOf box Is ErrorKKTPPC.FrmErr Then Continue For
-                                       shown = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                                       prompted = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
                                        box.Close()
                                        Exit For
                                    Next
@@ -29,7 +29,7 @@ Public Class FrmErrTests
         Finally
             timer.Dispose()
         End Try
-        Return shown
+        Return prompted
     End Function
 
     Private Shared Function Shown() As ErrorKKTPPC.FrmErr
