@@ -98,13 +98,16 @@ Public Class FrmErr
             P = InStr(P, TxtE.Text, S) + Len(S)
             TxtE.ScrollToCaret()
             P = 1
-            ' TxtD is searched only after TxtE matched. If the code is absent from TxtD, the error
-            ' from a start of -1 is skipped by On Error Resume Next.
+            ' TxtD is searched only after TxtE matched. If the code is absent from TxtD, nothing is
+            ' selected there.
             TxtD.Focus()
-            TxtD.SelectionStart = InStr(P, TxtD.Text, S) - 1
-            TxtD.SelectionLength = Len(S)
-            P = InStr(P, TxtD.Text, S) + Len(S)
-            TxtD.ScrollToCaret()
+            If InStr(P, TxtD.Text, S) <> 0 Then
+                TxtD.SelectionStart = InStr(P, TxtD.Text, S) - 1
+                TxtD.SelectionLength = Len(S)
+                P = InStr(P, TxtD.Text, S) + Len(S)
+                TxtD.ScrollToCaret()
+            Else : TxtD.SelectionLength = 0
+            End If
         Else : MsgBox("Искомая ошибка не найдена.")
         End If
     End Sub

@@ -94,11 +94,13 @@ Public Class FrmErrTests
             Assert.Equal(vbLf & "02 ", errors.SelectedText)
             Assert.Equal(vbLf & "02 ", actions.SelectedText)
 
-            ' A code missing from the actions window still selects it in the errors window.
+            ' A code missing from the actions window still selects it in the errors window, and
+            ' selects nothing in the actions window.
             actions.Text = "none" & vbCrLf
             form.Controls("TxtSearch").Text = "03"
             Assert.Null(Prompt(Sub() ClickMenu(form, "Найти")))
             Assert.Equal(vbLf & "03 ", errors.SelectedText)
+            Assert.Equal("", actions.SelectedText)
         End Using
     End Sub
 
