@@ -65,13 +65,13 @@ Partial Class FrmErr
         Me.EKR3102Kd = New System.Windows.Forms.TextBox()
         Me.ELVESMKd = New System.Windows.Forms.TextBox()
         Me.WAB04RKd = New System.Windows.Forms.TextBox()
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
+        Me.MnuFind = New System.Windows.Forms.MenuItem()
         Me.SuspendLayout()
         '
         'mainMenu1
         '
         Me.mainMenu1.MenuItems.Add(Me.MnuExit)
-        Me.mainMenu1.MenuItems.Add(Me.MenuItem1)
+        Me.mainMenu1.MenuItems.Add(Me.MnuFind)
         '
         'MnuExit
         '
@@ -554,9 +554,9 @@ Partial Class FrmErr
         Me.WAB04RKd.TabIndex = 42
         Me.WAB04RKd.Text = resources.GetString("WAB04RKd.Text")
         '
-        'MenuItem1
+        'MnuFind
         '
-        Me.MenuItem1.Text = "Найти"
+        Me.MnuFind.Text = "Найти"
         '
         'FrmErr
         '
@@ -655,5 +655,5 @@ Partial Class FrmErr
     Friend WithEvents ELVESMKd As System.Windows.Forms.TextBox
     Friend WithEvents WAB04RKd As System.Windows.Forms.TextBox
     Friend WithEvents MnuExit As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MnuFind As System.Windows.Forms.MenuItem
 End Class

@@ -80,7 +80,7 @@ Public Class FrmErr
         Me.Close()
     End Sub
 
-    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+    Private Sub MnuFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFind.Click
         On Error Resume Next
         Dim S As String
         ' P is reset to 1, so every search finds the first occurrence.
