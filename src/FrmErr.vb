@@ -88,7 +88,7 @@ Public Class FrmErr
         ' S is a line feed, the typed code and a space, so a code matches only at the start of a
         ' line other than the first and only when followed by a space. For "12", S is 4
         ' characters, and the highlight includes the line feed.
-        S = "" & vbLf & TxtSearch.Text & " "
+        S = vbLf & TxtSearch.Text & " "
         If InStr(P, TxtE.Text, S) <> 0 Then
             TxtE.Focus()
             ' InStr is 1-based and SelectionStart is 0-based, so a match at InStr 5 selects from
